@@ -8,6 +8,7 @@ Public Class Form1Tests
     Public Sub New()
         IO.Directory.CreateDirectory(folder)
         IO.Directory.SetCurrentDirectory(folder)
+        Environment.SetEnvironmentVariable("WLAN_PROFILE_STORE", IO.Path.Combine(folder, "store"))
         form.Show()
     End Sub
 
@@ -48,6 +49,34 @@ Public Class Form1Tests
         Dim oneX As XNamespace = "http://www.microsoft.com/networking/OneX/v1"
         Assert.Equal(cache, profile.Descendants(oneX + "cacheUserData").Single().Value)
         Assert.Equal(CurDir() & "\Tom & Jerry's.xml", Find(Of TextBox)("file_name").Text)
+    End Sub
+
+    ' Shell does not wait for netsh (stubs/netsh, first on PATH), so the store is polled for a while.
+    Private Function Stored(ByVal profileName As String) As String
+        Dim path As String = IO.Path.Combine(folder, "store", profileName & ".xml")
+        Dim waited As New Stopwatch()
+        waited.Start()
+        Do Until IO.File.Exists(path) OrElse waited.Elapsed.TotalSeconds > 20
+            Threading.Thread.Sleep(100)
+        Loop
+        Return IO.File.ReadAllText(path)
+    End Function
+
+    <Fact>
+    Public Sub CreateAndImportAddsTheCreatedProfileToTheStore()
+        Find(Of TextBox)("profile_name").Text = "Office Net"
+        Find(Of TextBox)("ssid").Text = "office"
+        Find(Of Button)("Button4").PerformClick()
+        Assert.Equal(IO.File.ReadAllText(IO.Path.Combine(folder, "Office Net.xml")), Stored("Office Net"))
+    End Sub
+
+    <Fact>
+    Public Sub ImportAddsTheProfileNamedInTheStep2Box()
+        Find(Of TextBox)("profile_name").Text = "Home"
+        Find(Of Button)("Button1").PerformClick()
+        Assert.False(IO.Directory.Exists(IO.Path.Combine(folder, "store")))
+        Find(Of Button)("Button2").PerformClick()
+        Assert.Equal(IO.File.ReadAllText(IO.Path.Combine(folder, "Home.xml")), Stored("Home"))
     End Sub
 
     <Fact>
